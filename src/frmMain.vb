@@ -41,9 +41,12 @@ Public Class frmMain
         Dim other As Integer
         Dim score As Integer
 
-        ' A failed conversion jumps to the Catch before any label is written, so the previous
-        ' totals stay on screen.
+        ' A failed conversion, or a criterion mark outside 0 to 5, jumps to the Catch before any
+        ' label is written, so the previous totals stay on screen.
         Try
+            For Each box In {txtOP1, txtOP2, txtOP3, txtOP4, txtOP5, txtOP6, txtID1, txtID2, txtIO1, txtIO2, txtIO3, txtIO4, txtPE1, txtPE2, txtPE3}
+                If CInt(box.Text) < 0 OrElse CInt(box.Text) > 5 Then Throw New ArgumentOutOfRangeException(box.Name)
+            Next
             'Calculation Area
             op = CInt(txtOP1.Text) + CInt(txtOP2.Text) + CInt(txtOP3.Text) + CInt(txtOP4.Text) + CInt(txtOP5.Text) + CInt(txtOP6.Text)
             ' Doubled so two criteria weigh 20. With every mark at 5 the totals are 30 + 20 + 20 +

@@ -68,22 +68,25 @@ Public Class frmMainTests
 
     <Fact>
     Public Sub BadMarkShowsErrorAndKeepsTotals()
-        Using form = Shown()
-            Click(form, "btnCalculate")
-            ' A valid change in every category, so a total written before the failure would show.
-            Type(form, "txtOP1=1 txtID1=1 txtIO1=1 txtPE1=1 txtOther=abc")
-            Dim caption As String = Nothing
-            Dim closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each open As Form In Application.OpenForms
-                                            If open IsNot form Then caption = open.Text : open.Close() : Exit For
-                                        Next
-                                    End Sub
-            closer.Start()
-            Click(form, "btnCalculate")
-            closer.Stop()
-            Assert.Equal("ERROR", caption)
-            Assert.Equal("30 20 20 30 0 100", Results(form))
-        End Using
+        ' Not a number, a mark above 5 and a negative mark.
+        For Each bad In {"txtOther=abc", "txtIO4=6", "txtID2=-1"}
+            Using form = Shown()
+                Click(form, "btnCalculate")
+                ' A valid change in every category, so a total written before the failure would show.
+                Type(form, "txtOP1=1 txtID1=1 txtIO1=1 txtPE1=1 " & bad)
+                Dim caption As String = Nothing
+                Dim closer As New Timer With {.Interval = 200}
+                AddHandler closer.Tick, Sub()
+                                            For Each open As Form In Application.OpenForms
+                                                If open IsNot form Then caption = open.Text : open.Close() : Exit For
+                                            Next
+                                        End Sub
+                closer.Start()
+                Click(form, "btnCalculate")
+                closer.Stop()
+                Assert.Equal("ERROR", caption)
+                Assert.Equal("30 20 20 30 0 100", Results(form))
+            End Using
+        Next
     End Sub
 End Class
